@@ -1,0 +1,146 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Private Sub SYFFavoritesHelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SYFFavoritesHelpToolStripMenuItem.Click
+        Process.Start("favhelp.html")
+
+    End Sub
+
+    Private Sub SYFURLViewerHelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SYFURLViewerHelpToolStripMenuItem.Click
+        Process.Start("viewerhelp.html")
+    End Sub
+
+    Private Sub SYFPasswordAdToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SYFPasswordAdToolStripMenuItem.Click
+        Process.Start("pswdhelp.html")
+    End Sub
+
+    Private Sub VisitSYFOnTheInternetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisitSYFOnTheInternetToolStripMenuItem.Click
+        Process.Start("redir.html")
+    End Sub
+
+
+    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
+
+        If TextBox20.Text = "" Then
+            MessageBox.Show("This Field Is Required" & vbNewLine & "It Has Been Left Empty", "Required Field Empty", MessageBoxButtons.OK, MessageBoxIcon.Question)
+        Else
+            ' The counter is raised before storing, so entries occupy indexes 1 to
+            ' numberblockedurlext and index 0 is never used. The array must be sized for at least
+            ' that many.
+            numberblockedurlext = numberblockedurlext + 1
+            blockedurlext(numberblockedurlext) = TextBox20.Text
+            ListBox3.Items.Add(blockedurlext(numberblockedurlext))
+            TextBox20.Text = ""
+            Label4.Text = "Extension Filters" & " - Blocking " & "" & numberblockedurlext & " " & "URLs extensions"
+        End If
+
+    End Sub
+
+
+    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
+
+        y = 0
+        For z = 1 To numberblockedurlext
+            ' The match ignores case. Every matching slot is blanked and counted in y, not just
+            ' the first.
+            If blockedurlext(z).ToLower() = TextBox19.Text.ToLower Then
+                y = y + 1 'found something
+                ' The blanked slot stays in the array. Saving skips empty slots.
+                blockedurlext(z) = "" 'erase
+            End If
+        Next
+        ' The list box removes only the first item equal to the typed text, and that comparison is
+        ' case-sensitive.
+        ListBox3.Items.Remove(TextBox19.Text)
+        If y = 0 Then
+            MessageBox.Show("The Search was completed without finding any instances of your requested word", "Not Found", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+            ListBox3.Show()
+            numberblockedurlext = numberblockedurlext - y
+            Label4.Text = "Extension Filters" & " - Blocking " & "" & numberblockedurlext & " " & "URLs extensions"
+        End If
+
+
+    End Sub
+
+    Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
+        TextBox19.Text = ListBox3.SelectedItem
+
+    End Sub
+
+    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
+
+        ' This DeleteFile throws if fext.wlf does not exist. The relative name resolves against
+        ' the current working directory.
+        My.Computer.FileSystem.DeleteFile("fext.wlf", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+        Dim textWriter As System.IO.StreamWriter = System.IO.File.AppendText("fext.wlf")
+        ' File layout: the count on the first line, then the non-empty entries, then blank padding
+        ' lines.
+        textWriter.WriteLine(numberblockedurlext)
+        For z = 1 To numberblockedurlext
+            If blockedurlext(z) <> "" Then
+                textWriter.WriteLine(blockedurlext(z))
+            End If
+        Next
+        ' This writes 121 - numberblockedurlext blank lines. For example, a count of 5 gives 116.
+        For z = numberblockedurlext To 120
+            textWriter.WriteLine()
+        Next
+        textWriter.Close()
+        MessageBox.Show("The URL Extension List has been saved", "URL Extension List Saved", MessageBoxButtons.OK, MessageBoxIcon.Question)
+
+
+    End Sub
+
+    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
+        ' Five passes. Each one kills every running browzoff process, then spins for 0.2 s, about
+        ' 1 s in all.
+        For z = 1 To 5
+            Dim p As Process
+            For Each p In Process.GetProcessesByName("browzoff")
+                p.CloseMainWindow()
+                p.Kill()
+            Next
+
+            Dim Start2, Finish2 As Double
+            Start2 = Timer
+            Finish2 = Start2 + 0.2
+            ' This busy-waits on the UI thread, so the form does not respond until the loop ends.
+            Do While Timer < Finish2
+            Loop
+        Next
+        MessageBox.Show("BROWZoff Technology stopped." & vbNewLine & "Access to Internet Browsers allowed", "BROWZoff Technology", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+    End Sub
+
+    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
+        process.start("browzoff.exe")
+        MessageBox.Show("BROWZoff Technology started." & vbNewLine & "Access to Internet Browsers DENIED", "BROWZoff Technology", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+    End Sub
+
+    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
+        Try
+            ' CopyFile without overwrite throws if browzoff.exe is already in the startup folder,
+            ' so a second install shows the failure message.
+            My.Computer.FileSystem.CopyFile("browzoff.exe", "C:\Documents and Settings\All Users\Start Menu\Programs\Startup\browzoff.exe")
+            MessageBox.Show("BROWZoff Technology installed in startup." & vbNewLine & "Internet access will be disabled upon system startup." & vbNewLine & vbNewLine & "You must restart your computer for the BROWZoff" & vbNewLine & "technology to take effect!", "BROWZoff Technology", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        Catch ex As Exception
+            MessageBox.Show("BROWZoff could not initiate to add itself" & vbNewLine & "To the start panel", "BROWZoff Technology", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End Try
+    End Sub
+
+    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
+        Try
+            ' A missing file raises an exception here, which leads to the failure message.
+            My.Computer.FileSystem.DeleteFile("C:\Documents and Settings\All Users\Start Menu\Programs\Startup\browzoff.exe", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            MessageBox.Show("BROWZoff removed from startup." & vbNewLine & vbNewLine & "You must restart your computer for these settings to take place!", "BROWZoff Technology", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        Catch ex As Exception
+            MessageBox.Show("Unable to remove BROWZoff from startup." & vbNewLine & "The file may not be present, or it may have been renamed.", "BROWZoff Technology", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End Try
+    End Sub
+
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+        Process.Start("bthelp.html")
+    End Sub
+
+
+End Class

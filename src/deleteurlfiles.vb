@@ -1,0 +1,24 @@
+Public Class deleteurlfiles
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Try
+            ' Only the top level of the current working directory is searched. A three-letter
+            ' pattern like this also matches extensions that merely start with ulf.
+            For Each foundFile As String In _
+           System.IO.Directory.GetFiles( _
+            System.IO.Directory.GetCurrentDirectory(), "*.ulf")
+
+                My.Computer.FileSystem.DeleteFile(foundFile, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            Next
+        Catch ex As Exception
+            ' A failure ends the loop, so the files after it remain.
+            Console.WriteLine("The process failed: {0}", ex.ToString())
+        End Try
+        MessageBox.Show("done")
+        Me.Close()
+    End Sub
+
+End Class
