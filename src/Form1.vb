@@ -127,7 +127,7 @@ Dim x As Integer
 Dim y As Integer
 Dim z As Integer
 Dim errorpagestring As String
-Dim password As String = ""
+Friend password As String = ""
 Dim passwdload As String
 Dim midstr As String
 Dim tci As Integer

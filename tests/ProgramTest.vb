@@ -1,0 +1,98 @@
+' Base of the tests: each test runs the program's own forms in a fresh working folder seeded with
+' the settings files that ship with the program, through the default instances MyApplication uses.
+<Apartment(Threading.ApartmentState.STA)>
+Public MustInherit Class ProgramTest
+    Protected folder As String
+    Private startFolder As String
+
+    <SetUp>
+    Public Sub SeedFolder()
+        startFolder = Directory.GetCurrentDirectory()
+        folder = Path.Combine(Path.GetTempPath(), "dravono-test-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        For Each seedFile In Directory.GetFiles(Path.Combine(TestContext.CurrentContext.TestDirectory, "seed"))
+            File.Copy(seedFile, Path.Combine(folder, Path.GetFileName(seedFile)))
+        Next
+        Directory.SetCurrentDirectory(folder)
+    End Sub
+
+    <TearDown>
+    Public Sub CloseForms()
+        CloseAll()
+        Directory.SetCurrentDirectory(startFolder)
+        Try
+            Directory.Delete(folder, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+
+    Protected Shared Sub CloseAll()
+        ' The newest first, so that the password form is closed before the main form
+        Dim openForms = Application.OpenForms.Cast(Of Form)().Reverse().ToList()
+        For Each openForm In openForms
+            openForm.Close()
+            openForm.Dispose()
+        Next
+        Application.DoEvents()
+    End Sub
+
+    Friend Shared ReadOnly Property Forms As Global.dravono.My.MyProject.MyForms
+        Get
+            Return Global.dravono.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Starts the program as MyApplication does: shows the default Form1.</summary>
+    Protected Shared Function StartProgram() As Form1
+        Dim main = Forms.Form1
+        main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
+    ''' <summary>Types the password into the password form and presses OK; returns the message boxes shown.</summary>
+    Protected Shared Function EnterPassword(ByVal typed As String) As List(Of String)
+        Forms.passwordform.TextBox1.Text = typed
+        Return MessagesDuring(Sub() Forms.passwordform.Button1.PerformClick())
+    End Function
+
+    ''' <summary>Starts the program and passes its password form with the password given.</summary>
+    Protected Shared Function StartUnlocked(Optional ByVal typed As String = "") As Form1
+        Dim main = StartProgram()
+        Assert.IsEmpty(EnterPassword(typed))
+        Assert.IsTrue(main.Enabled)
+        Return main
+    End Function
+
+    ''' <summary>Closes the program and starts it again in the same folder.</summary>
+    Protected Shared Function Restart(Optional ByVal typed As String = "") As Form1
+        CloseAll()
+        Return StartUnlocked(typed)
+    End Function
+
+    ''' <summary>Runs the action, answering each message box it shows; returns their captions.</summary>
+    Protected Shared Function MessagesDuring(ByVal action As Action) As List(Of String)
+        Dim captions As New List(Of String)
+        Dim answer As New Timer With {.Interval = 50}
+        AddHandler answer.Tick,
+            Sub()
+                For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                    captions.Add(box.Text)
+                    box.Close()
+                Next
+            End Sub
+        answer.Start()
+        Try
+            action()
+            Application.DoEvents()
+        Finally
+            answer.Stop()
+            answer.Dispose()
+        End Try
+        Return captions
+    End Function
+
+    Protected Function ReadLines(ByVal name As String) As String()
+        Return File.ReadAllLines(Path.Combine(folder, name))
+    End Function
+End Class
