@@ -2,8 +2,9 @@ Public Class passwordform
     Dim passwordaccepted As Boolean
 
     Private Sub passwordform_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        'The main form stays locked until the right password is typed
-        Form1.Enabled = False
+        'The main form stays locked until the right password is typed. It is locked once the message
+        'loop runs: under Mono a main form disabled before Application.Run can't be enabled again.
+        Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub() Form1.Enabled = False))
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
