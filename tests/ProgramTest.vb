@@ -92,6 +92,20 @@ Public MustInherit Class ProgramTest
         Return captions
     End Function
 
+    ''' <summary>Opens the tab that holds the control and clicks it; returns the message boxes shown.</summary>
+    Protected Shared Function Click(ByVal target As Control) As List(Of String)
+        Dim page = target.Parent
+        While page IsNot Nothing AndAlso TypeOf page IsNot TabPage
+            page = page.Parent
+        End While
+        If page IsNot Nothing Then CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
+        Application.DoEvents()
+        If TypeOf target Is IButtonControl Then
+            Return MessagesDuring(Sub() CType(target, IButtonControl).PerformClick())
+        End If
+        Return MessagesDuring(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty}))
+    End Function
+
     Protected Function ReadLines(ByVal name As String) As String()
         Return File.ReadAllLines(Path.Combine(folder, name))
     End Function
