@@ -41,12 +41,12 @@ Partial Public Class Form1
 
         y = 0
         For z = 1 To numberblockedurlext
-            ' The match ignores case. Every matching slot is blanked and counted in y, not just
-            ' the first.
+            ' The match ignores case. Every matching entry is counted in y, not just the first,
+            ' and the entries after it move down to close the gap.
             If blockedurlext(z).ToLower() = TextBox19.Text.ToLower Then
                 y = y + 1 'found something
-                ' The blanked slot stays in the array. Saving skips empty slots.
-                blockedurlext(z) = "" 'erase
+            Else
+                blockedurlext(z - y) = blockedurlext(z)
             End If
         Next
         ' The list box removes only the first item equal to the typed text, and that comparison is
