@@ -453,6 +453,15 @@ Partial Public Class Form1
 
     End Sub
 
+    Private Sub OpenURLbutton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenURLbutton.Click
+        'open a URL file and show it in the viewer
+        If OpenURLfiledialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            urlfile = OpenURLfiledialog.FileName
+            urltext = My.Computer.FileSystem.ReadAllText(urlfile)
+            UrlTextBox.Text = urltext
+        End If
+    End Sub
+
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
 
         Printing()

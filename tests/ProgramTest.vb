@@ -70,15 +70,21 @@ Public MustInherit Class ProgramTest
         Return StartUnlocked(typed)
     End Function
 
-    ''' <summary>Runs the action, answering each message box it shows; returns their captions.</summary>
-    Protected Shared Function MessagesDuring(ByVal action As Action) As List(Of String)
+    ''' <summary>Runs the action, answering each message box it shows; returns their captions.
+    ''' Any other modal dialog is handed to answerDialog.</summary>
+    Protected Shared Function MessagesDuring(ByVal action As Action, Optional ByVal answerDialog As Action(Of Form) = Nothing) As List(Of String)
         Dim captions As New List(Of String)
         Dim answer As New Timer With {.Interval = 50}
         AddHandler answer.Tick,
             Sub()
-                For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                    captions.Add(box.Text)
-                    box.Close()
+                For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToList()
+                    If box.GetType().Name = "MessageBoxForm" Then
+                        ' A box without a caption is known by its text
+                        captions.Add(If(box.Text <> "", box.Text, CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box))))
+                        box.Close()
+                    ElseIf answerDialog IsNot Nothing Then
+                        answerDialog(box)
+                    End If
                 Next
             End Sub
         answer.Start()
@@ -93,7 +99,7 @@ Public MustInherit Class ProgramTest
     End Function
 
     ''' <summary>Opens the tab that holds the control and clicks it; returns the message boxes shown.</summary>
-    Protected Shared Function Click(ByVal target As Control) As List(Of String)
+    Protected Shared Function Click(ByVal target As Control, Optional ByVal answerDialog As Action(Of Form) = Nothing) As List(Of String)
         Dim page = target.Parent
         While page IsNot Nothing AndAlso TypeOf page IsNot TabPage
             page = page.Parent
@@ -101,9 +107,9 @@ Public MustInherit Class ProgramTest
         If page IsNot Nothing Then CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
         Application.DoEvents()
         If TypeOf target Is IButtonControl Then
-            Return MessagesDuring(Sub() CType(target, IButtonControl).PerformClick())
+            Return MessagesDuring(Sub() CType(target, IButtonControl).PerformClick(), answerDialog)
         End If
-        Return MessagesDuring(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty}))
+        Return MessagesDuring(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty}), answerDialog)
     End Function
 
     Protected Function ReadLines(ByVal name As String) As String()
