@@ -70,17 +70,23 @@ Public MustInherit Class ProgramTest
         Return StartUnlocked(typed)
     End Function
 
+    ''' <summary>The texts of the message boxes that the last click or action showed.</summary>
+    Protected Shared ReadOnly MessageTexts As New List(Of String)
+
     ''' <summary>Runs the action, answering each message box it shows; returns their captions.
     ''' Any other modal dialog is handed to answerDialog.</summary>
     Protected Shared Function MessagesDuring(ByVal action As Action, Optional ByVal answerDialog As Action(Of Form) = Nothing) As List(Of String)
         Dim captions As New List(Of String)
+        MessageTexts.Clear()
         Dim answer As New Timer With {.Interval = 50}
         AddHandler answer.Tick,
             Sub()
                 For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToList()
                     If box.GetType().Name = "MessageBoxForm" Then
                         ' A box without a caption is known by its text
-                        captions.Add(If(box.Text <> "", box.Text, CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box))))
+                        Dim text = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box))
+                        MessageTexts.Add(text)
+                        captions.Add(If(box.Text <> "", box.Text, text))
                         box.Close()
                     ElseIf answerDialog IsNot Nothing Then
                         answerDialog(box)
