@@ -1163,6 +1163,9 @@ Partial Public Class Form1
             ' differ between machines with different regional settings. The string item is
             ' replaced, not changed in place, because strings cannot be modified.
             ListBox1.Items(z) = ListBox1.Items(z).ToString.ToLower
+            ' The badword array, which the Word Filters tab adds to, removes from and saves,
+            ' holds the same list from index 1.
+            badword(z + 1) = ListBox1.Items(z)
         Next
         ' Shows the raw item count, duplicates included, with the label text on a second line.
         MessageBox.Show(CStr(badwordtotal) & vbCrLf & "Words Placed in list")
@@ -1179,11 +1182,10 @@ Partial Public Class Form1
         ' Deleting first is what makes the file hold only this run's list instead of the old list
         ' followed by the new one. The writer uses UTF-8 encoding.
         Dim wnl As StreamWriter = File.AppendText("loader.wlf")
-        ' The header line is the last zero-based index, not the entry count: 1132 entries give a
-        ' header of 1131. Any reader of this file has to add one to get the number of word lines
-        ' that follow, and this value must stay in step with the number of lines the loop below
-        ' writes.
-        wnl.WriteLine(CStr(badwordtotal - 1))
+        ' The header line is the entry count: 1132 entries give a header of 1132. The start-up
+        ' load reads that many word lines, so this value must stay in step with the number of
+        ' lines the loop below writes.
+        wnl.WriteLine(CStr(badwordtotal))
         ' Walks the list again after lowercasing, so only lowercase text reaches the file.
         For z = 0 To badwordtotal - 1 Step 1
             ' Empty entries are skipped. Because the header is computed before this check,

@@ -1169,6 +1169,8 @@ Partial Public Class Form1
             ' the current culture, so letters with culture-specific casing can lower differently
             ' on other systems.
             ListBox1.Items.Item(z) = ListBox1.Items.Item(z).ToString.ToLower
+            ' The badword array, which the loop below writes out, holds the same list from index 1.
+            badword(z + 1) = ListBox1.Items.Item(z)
         Next
         ' Shows the number on its own line, then the caption. For example, a count of 3 displays
         ' "3", a line break, and "Words Placed in list".
@@ -1188,10 +1190,9 @@ Partial Public Class Form1
         ' The first line is the count as plain digits, taken from the ListBox total and not from
         ' the number of word lines written below. For example, 1000 is written as "1000".
         myfile.WriteLine(CStr(badwordtotal))
-        ' This loop reads the badword array, not ListBox1, and runs from index 1, not 0. The
-        ' entries added above reach the file only if badword holds them at indices 1 through
-        ' badwordtotal. badword must have an upper bound of at least badwordtotal, or indexing
-        ' past its end throws IndexOutOfRangeException.
+        ' This loop reads the badword array, filled from ListBox1 above, and runs from index 1,
+        ' not 0. badword must have an upper bound of at least badwordtotal, or indexing past its
+        ' end throws IndexOutOfRangeException.
         For z = 1 To badwordtotal
             ' Empty elements are skipped, and in Visual Basic a Nothing string also compares equal
             ' to "", so unset elements are skipped too. Each skip leaves one fewer word line than

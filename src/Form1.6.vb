@@ -665,6 +665,9 @@ Partial Public Class Form1
             ' if an entry above is later typed with capitals. ToLower uses the current culture's
             ' casing rules.
             ListBox1.Items(z) = ListBox1.Items(z).ToString.ToLower
+            ' The badword array, which the save loop below writes out, holds the same list from
+            ' index 1.
+            badword(z + 1) = ListBox1.Items(z)
         Next
 
 
@@ -690,9 +693,8 @@ Partial Public Class Form1
         ' that order.
         usFile2.WriteLine(CStr(badwordtotal))
         ' The words written here come from the badword array, read from index 1 up to
-        ' badwordtotal, and not from ListBox1. This loop is 1-based while the lowercasing loop
-        ' above is 0-based, so badword(1) lines up with ListBox1.Items(0) only if the array was
-        ' filled that way.
+        ' badwordtotal. This loop is 1-based while the lowercasing loop above is 0-based, and
+        ' that loop filled badword(1) from ListBox1.Items(0).
         For z = 1 To badwordtotal
             ' An empty entry is skipped without writing a line. In that case fewer word lines
             ' follow than the count on the first line, and any reader of the file must cope with

@@ -769,6 +769,9 @@ Partial Public Class Form1
             ' lowercase, so only uppercase letters would change here. Assigning back replaces the
             ' item in place, so the count stays the same.
             ListBox1.Items(z) = ListBox1.Items(z).ToString.ToLower
+            ' The badword array, which the save loop below writes out, holds the same list from
+            ' index 1.
+            badword(z + 1) = ListBox1.Items(z)
         Next
 
         ' The count goes on the first line of the message and the caption text on the second.
@@ -794,7 +797,7 @@ Partial Public Class Form1
         yx.WriteLine(CStr(badwordtotal))
 
         ' This loop is 1-based over badword, while the lowercase loop above is 0-based over
-        ' ListBox1.Items. Index z here and index z in ListBox1 do not refer to the same position.
+        ' ListBox1.Items. badword(z) here holds ListBox1.Items(z - 1).
         For z = 1 To badwordtotal
             ' Empty strings get no line at all. Each one skipped leaves one fewer entry line than
             ' the count in the header, and the padding below does not make up for it.
