@@ -6,12 +6,15 @@ Public Class deleteurlfiles
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             ' Only the top level of the current working directory is searched. A three-letter
-            ' pattern like this also matches extensions that merely start with ulf.
+            ' pattern like this also matches extensions that merely start with ulf, so only
+            ' files whose extension is exactly ulf are deleted.
             For Each foundFile As String In _
            System.IO.Directory.GetFiles( _
             System.IO.Directory.GetCurrentDirectory(), "*.ulf")
 
-                My.Computer.FileSystem.DeleteFile(foundFile, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                If System.IO.Path.GetExtension(foundFile).ToLower() = ".ulf" Then
+                    My.Computer.FileSystem.DeleteFile(foundFile, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                End If
             Next
         Catch ex As Exception
             ' A failure ends the loop, so the files after it remain.
