@@ -385,6 +385,7 @@ Partial Public Class Form1
 
                 My.Computer.FileSystem.DeleteFile("msp403c.dll", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
                 My.Computer.FileSystem.WriteAllText("msp403c.dll", passwordnew1, 1)
+                password = TextBox15.Text
 
             Else
                 MessageBox.Show("Passwords do not match, they will not be changed", "Passwords do not match", MessageBoxButtons.OK, MessageBoxIcon.Error)
