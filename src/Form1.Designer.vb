@@ -1801,7 +1801,7 @@ Partial Class Form1
         '
         'OpenURLfiledialog
         '
-        Me.OpenURLfiledialog.Filter = """URL files (*.ulf)|*.ulf|All files (*.*)|*.*"""
+        Me.OpenURLfiledialog.Filter = "URL files (*.ulf)|*.ulf|All files (*.*)|*.*"
         '
         'PrintPreviewDialog1
         '
