@@ -5,11 +5,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 
-    ''' <summary>
-    ''' Restores the built-in default filter list, shows how many words it holds, and rewrites
-    ''' loader.wlf with a count line, the entries and blank padding. Anything typed into ListBox1
-    ''' before the click is lost.
-    ''' </summary>
     Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
 
         'load defualt list
@@ -17,8 +12,6 @@ Partial Public Class Form1
         ListBox1.Items.Clear()
 
 
-        ' The defaults are added in this fixed order. A spaced and an unspaced form of a phrase,
-        ' such as "3rd eye" and "3rdeye", are separate entries, and each one adds to the count.
         ListBox1.Items.Add("sex")
         ListBox1.Items.Add("warez")
         ListBox1.Items.Add("crackz")
@@ -553,8 +546,6 @@ Partial Public Class Form1
         ListBox1.Items.Add("screw you")
         ListBox1.Items.Add("screwyou")
         ListBox1.Items.Add("scrotum")
-        ' This is the second "sex" entry after the one at the top. ListBox1 keeps duplicates, so
-        ' badwordtotal counts it twice.
         ListBox1.Items.Add("sex")
         ListBox1.Items.Add("shaggin")
         ListBox1.Items.Add("shagging")
@@ -703,8 +694,6 @@ Partial Public Class Form1
         ListBox1.Items.Add("willie wanker")
         ListBox1.Items.Add("williewanker")
         ListBox1.Items.Add("wuutang")
-        ' This "ass" group is added after the w entries, so insertion order is not alphabetical,
-        ' and the index of every later item depends on it.
         ListBox1.Items.Add("ass bagger")
         ListBox1.Items.Add("ass blaster")
         ListBox1.Items.Add("ass clown")
@@ -765,61 +754,36 @@ Partial Public Class Form1
 
         'make all lowercase
         For z = 0 To badwordtotal - 1
-            ' ToLower with no arguments uses the current culture. The defaults are already
-            ' lowercase, so only uppercase letters would change here. Assigning back replaces the
-            ' item in place, so the count stays the same.
             ListBox1.Items(z) = ListBox1.Items(z).ToString.ToLower
             ' The badword array, which the save loop below writes out, holds the same list from
             ' index 1.
             badword(z + 1) = ListBox1.Items(z)
         Next
 
-        ' The count goes on the first line of the message and the caption text on the second.
         MessageBox.Show(badwordtotal & vbCrLf & "Words Placed in list")
-        ' The label shows the same badwordtotal as the message box, taken after the duplicates and
-        ' spaced variants are counted. For the defaults above that is 735.
         Label2.Text = "Word Filters - Blocking " & badwordtotal & " Words From View"
 
         'save it
         If My.Computer.FileSystem.FileExists("loader.wlf") Then
-            ' DeleteFile only shows a dialog if it hits an error, with no progress window.
-            ' DeletePermanently skips the Recycle Bin, so the old list cannot be restored from
-            ' there. The relative name resolves against the process working directory, not the
-            ' executable folder.
             My.Computer.FileSystem.DeleteFile("loader.wlf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
         End If
 
-        ' AppendText adds to an existing file and creates a missing one. Deleting the file just
-        ' before makes this call start an empty file, so the earlier contents are not kept.
         Dim yx As StreamWriter = File.AppendText("loader.wlf")
-        ' The first line of loader.wlf holds the count as plain decimal text, before any entry. A
-        ' reader of the file can take it as the number of entries that follow.
         yx.WriteLine(CStr(badwordtotal))
 
-        ' This loop is 1-based over badword, while the lowercase loop above is 0-based over
-        ' ListBox1.Items. badword(z) here holds ListBox1.Items(z - 1).
         For z = 1 To badwordtotal
-            ' Empty strings get no line at all. Each one skipped leaves one fewer entry line than
-            ' the count in the header, and the padding below does not make up for it.
             If badword(z) <> "" Then
                 yx.WriteLine(badword(z))
             End If
         Next
 
-        ' Blank lines fill the file up to index 1200. With the 735 defaults that is 1200 - 735 =
-        ' 465 empty lines, so the file has 1 + 735 + 465 = 1201 lines when no entry is skipped. If
-        ' badwordtotal is 1200 or more, the loop runs zero times and no padding is written.
         For z = badwordtotal + 1 To 1200
             yx.WriteLine()
         Next
 
-        ' Close flushes the buffered lines to disk and releases the file. Until it runs,
-        ' loader.wlf may hold only part of the list.
         yx.Close()
 
 
-        ' This confirmation only appears after Close returns. An exception in the delete or the
-        ' writes above leaves the method before it is shown.
         MessageBox.Show("The Filter List has been saved", "Filter List Saved", MessageBoxButtons.OK, MessageBoxIcon.Question)
 
 

@@ -24,9 +24,6 @@ Partial Public Class Form1
         If TextBox20.Text = "" Then
             MessageBox.Show("This Field Is Required" & vbNewLine & "It Has Been Left Empty", "Required Field Empty", MessageBoxButtons.OK, MessageBoxIcon.Question)
         Else
-            ' The counter is raised before storing, so entries occupy indexes 1 to
-            ' numberblockedurlext and index 0 is never used. The array must be sized for at least
-            ' that many.
             numberblockedurlext = numberblockedurlext + 1
             blockedurlext(numberblockedurlext) = TextBox20.Text
             ListBox3.Items.Add(blockedurlext(numberblockedurlext))
@@ -41,16 +38,12 @@ Partial Public Class Form1
 
         y = 0
         For z = 1 To numberblockedurlext
-            ' The match ignores case. Every matching entry is counted in y, not just the first,
-            ' and the entries after it move down to close the gap.
             If blockedurlext(z).ToLower() = TextBox19.Text.ToLower Then
                 y = y + 1 'found something
             Else
                 blockedurlext(z - y) = blockedurlext(z)
             End If
         Next
-        ' The list box removes only the first item equal to the typed text, and that comparison is
-        ' case-sensitive.
         ListBox3.Items.Remove(TextBox19.Text)
         If y = 0 Then
             MessageBox.Show("The Search was completed without finding any instances of your requested word", "Not Found", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -70,8 +63,6 @@ Partial Public Class Form1
 
     Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
 
-        ' This DeleteFile throws if fext.wlf does not exist. The relative name resolves against
-        ' the current working directory.
         My.Computer.FileSystem.DeleteFile("fext.wlf", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
         Dim textWriter As System.IO.StreamWriter = System.IO.File.AppendText("fext.wlf")
         ' File layout: the count on the first line, then the non-empty entries, then blank padding
@@ -82,7 +73,6 @@ Partial Public Class Form1
                 textWriter.WriteLine(blockedurlext(z))
             End If
         Next
-        ' This writes 121 - numberblockedurlext blank lines. For example, a count of 5 gives 116.
         For z = numberblockedurlext To 120
             textWriter.WriteLine()
         Next
@@ -105,7 +95,6 @@ Partial Public Class Form1
             Dim Start2, Finish2 As Double
             Start2 = Timer
             Finish2 = Start2 + 0.2
-            ' This busy-waits on the UI thread, so the form does not respond until the loop ends.
             Do While Timer < Finish2
             Loop
         Next
@@ -119,8 +108,6 @@ Partial Public Class Form1
 
     Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
         Try
-            ' CopyFile without overwrite throws if browzoff.exe is already in the startup folder,
-            ' so a second install shows the failure message.
             My.Computer.FileSystem.CopyFile("browzoff.exe", "C:\Documents and Settings\All Users\Start Menu\Programs\Startup\browzoff.exe")
             MessageBox.Show("BROWZoff Technology installed in startup." & vbNewLine & "Internet access will be disabled upon system startup." & vbNewLine & vbNewLine & "You must restart your computer for the BROWZoff" & vbNewLine & "technology to take effect!", "BROWZoff Technology", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Catch ex As Exception
@@ -130,7 +117,6 @@ Partial Public Class Form1
 
     Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
         Try
-            ' A missing file raises an exception here, which leads to the failure message.
             My.Computer.FileSystem.DeleteFile("C:\Documents and Settings\All Users\Start Menu\Programs\Startup\browzoff.exe", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
             MessageBox.Show("BROWZoff removed from startup." & vbNewLine & vbNewLine & "You must restart your computer for these settings to take place!", "BROWZoff Technology", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Catch ex As Exception

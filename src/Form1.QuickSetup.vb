@@ -13,16 +13,9 @@ Partial Public Class Form1
         CheckBox6.Checked = False
         CheckBox7.Checked = False
         CheckBox8.Checked = False
-        ' The old file is removed so the appends below build it fresh with exactly eight lines.
-        ' The relative name resolves against the current working directory, and if the file is
-        ' absent DeleteFile throws, so nothing below runs.
         My.Computer.FileSystem.DeleteFile("msp404mm.dll", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
         Dim mysettings As System.IO.StreamWriter
         mysettings = File.AppendText("msp404mm.dll")
-        ' X = True = True is read as (X = True) = True, so the test is just X. Lines go in the
-        ' fixed order CheckBox1, 3, 4, 5, 6, 7, 8, 9, and reordering them changes which line
-        ' stands for which box. With CheckBox3 and CheckBox9 clear, this preset writes true,
-        ' false, true, false, false, false, false, false.
         If CheckBox1.Checked = True = True Then
             mysettings.WriteLine("true")
         Else
@@ -66,7 +59,6 @@ Partial Public Class Form1
             mysettings.WriteLine("false")
         End If
         MessageBox.Show("Main setting changes are now complete", "Main Setup Completed", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        ' Close flushes and releases the file, which stays open while the message box is showing.
         mysettings.Close()
     End Sub
 
@@ -242,13 +234,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button50.Click
-        ' Process.Start opens the file with the program associated with its type. The relative
-        ' name is looked up in the current working directory.
         System.Diagnostics.Process.Start("update.html")
     End Sub
 
     Private Sub SpecialConsiderationsManualToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpecialConsiderationsManualToolStripMenuItem.Click
-        ' This needs a program registered for .pdf files.
         System.Diagnostics.Process.Start("scm.pdf")
     End Sub
 End Class

@@ -1,20 +1,8 @@
 Imports System.IO
 Partial Public Class Form1
 	Inherits System.Windows.Forms.Form
-    ''' <summary>
-    ''' Replaces the list with the built-in set, lowercases every entry, shows the count, then
-    ''' rewrites loader.wlf. The file holds the count on its first line, then the non-empty badword
-    ''' entries from index 1 up, then blank lines up to index 1200. The steps run in this order
-    ''' because the count is taken from the list before it is written out.
-    ''' </summary>
     Private Sub Button47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button47.Click
-        ' Clearing first keeps repeated clicks from stacking a second copy of the set. Without it,
-        ' the count and the label would show the old and new entries added together.
         ListBox1.Items.Clear()
-        ' Each entry has one space before and one after. The spaces are part of the stored string
-        ' and nothing below trims them, so they stay after lowercasing. Spaced, joined and
-        ' hyphenated forms of a phrase are listed as separate entries because each is a literal
-        ' string.
         ListBox1.Items.Add(" 2 ON 1 ")
         ListBox1.Items.Add(" 3RD LEG ")
         ListBox1.Items.Add(" 3RDLEG ")
@@ -119,8 +107,6 @@ Partial Public Class Form1
         ListBox1.Items.Add(" BIATCH ")
         ListBox1.Items.Add(" BIG ASS ")
         ListBox1.Items.Add(" BIG BITCH ")
-        ' ListBox keeps duplicate items, so this entry and the identical one above are both
-        ' counted in badwordtotal. Both are also shown in the list.
         ListBox1.Items.Add(" BIG BITCH ")
         ListBox1.Items.Add(" BIG BUTT ")
         ListBox1.Items.Add(" BIGASS ")
@@ -366,7 +352,6 @@ Partial Public Class Form1
         ListBox1.Items.Add(" EVL ")
         ListBox1.Items.Add(" EXCREMENT ")
         ListBox1.Items.Add(" F TOYOTA ")
-        ' Periods, hyphens and ampersands are stored as written; lowercasing changes letters only.
         ListBox1.Items.Add(" F.I.N.E. ")
         ListBox1.Items.Add(" F.U.C.K. ")
         ListBox1.Items.Add(" FACE FUCKER ")
@@ -1154,69 +1139,27 @@ Partial Public Class Form1
         ListBox1.Items.Add(" WUUTANG ")
         ListBox1.Items.Add(" XXX ")
         ListBox1.Items.Add(" YELLOW MAN ")
-        ' This entry ends with two spaces, not one. ToLower keeps both, so its stored form differs
-        ' from the single-space pattern of the others.
         ListBox1.Items.Add(" YELLOWMAN  ")
-        ' The total is taken from the list after every Add. It therefore counts duplicates and
-        ' reflects exactly what the list holds at this point. The same value drives the message,
-        ' the label, the file header and the padding below.
         badwordtotal = ListBox1.Items.Count
-        ' ListBox indices are zero-based, so the loop runs 0 to Count - 1. With an empty list the
-        ' range is 0 to -1 and the body never runs.
         For z = 0 To badwordtotal - 1
-            ' Assigning through Items.Item replaces the item at that index with the lowercased
-            ' string, so the list shows lowercase afterwards. ToLower without arguments follows
-            ' the current culture, so letters with culture-specific casing can lower differently
-            ' on other systems.
             ListBox1.Items.Item(z) = ListBox1.Items.Item(z).ToString.ToLower
             ' The badword array, which the loop below writes out, holds the same list from index 1.
             badword(z + 1) = ListBox1.Items.Item(z)
         Next
-        ' Shows the number on its own line, then the caption. For example, a count of 3 displays
-        ' "3", a line break, and "Words Placed in list".
         MessageBox.Show(badwordtotal & vbNewLine & "Words Placed in list")
-        ' The label uses the same count as the message, including any duplicates.
         Label2.Text = "Word Filters - Blocking " & badwordtotal & " Words From View"
-        ' loader.wlf is a relative path, so it resolves against the process's current directory,
-        ' not the program folder. If the file is not there, DeleteFile throws
-        ' FileNotFoundException and nothing below runs. OnlyErrorDialogs shows dialogs only when
-        ' deletion fails. DeletePermanently bypasses the Recycle Bin, so the previous list cannot
-        ' be restored from there.
         My.Computer.FileSystem.DeleteFile("loader.wlf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
-        ' AppendText creates the file when it is absent and otherwise writes at its end. The
-        ' delete above must come first, or this run's content would follow whatever the old file
-        ' held. File.AppendText writes UTF-8 without a byte order mark.
         Dim myfile As StreamWriter = File.AppendText("loader.wlf")
-        ' The first line is the count as plain digits, taken from the ListBox total and not from
-        ' the number of word lines written below. For example, 1000 is written as "1000".
         myfile.WriteLine(CStr(badwordtotal))
-        ' This loop reads the badword array, filled from ListBox1 above, and runs from index 1,
-        ' not 0. badword must have an upper bound of at least badwordtotal, or indexing past its
-        ' end throws IndexOutOfRangeException.
         For z = 1 To badwordtotal
-            ' Empty elements are skipped, and in Visual Basic a Nothing string also compares equal
-            ' to "", so unset elements are skipped too. Each skip leaves one fewer word line than
-            ' the count in the header. Anything reading the file by position then sees words
-            ' shifted up and extra blank lines at the end.
             If badword(z) <> "" Then
-                ' Written exactly as stored in badword; no lowercasing or trimming happens on this
-                ' path.
                 myfile.WriteLine(badword(z))
             End If
         Next
-        ' Pads with blank lines so positions up to 1200 exist after the header. With a count of
-        ' 1000 and no empty entries, this writes 200 blank lines, giving 1 + 1000 + 200 = 1201
-        ' lines. When badwordtotal is 1200 or more, the start exceeds the end and no padding is
-        ' written. In that case the file holds only the header and the word lines.
         For z = badwordtotal + 1 To 1200
-            ' WriteLine with no argument writes just the line terminator, giving an empty line.
             myfile.WriteLine()
         Next
-        ' Close flushes buffered text and releases the file. Until it returns, the file on disk
-        ' may be incomplete, and other code opening loader.wlf may see a partial list.
         myfile.Close()
-        ' Reached only after the delete, every write and the close have completed without an
-        ' exception. The message therefore appears only when the file was fully rewritten.
         MessageBox.Show("The Filter List has been saved", "Filter List Saved", MessageBoxButtons.OK, MessageBoxIcon.Question)
     End Sub
 End Class

@@ -1,21 +1,11 @@
 Imports System.IO
 Partial Public Class Form1
 
-    ''' <summary>
-    ''' This handler replaces the filter word list with the built-in short list. It then lowercases
-    ''' the entries, shows the count, updates the label and rewrites loader.wlf. Each click repeats
-    ''' the whole sequence from an empty list.
-    ''' </summary>
     Private Sub Button48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button48.Click
-        ' The list is emptied first, so the built-in words replace the current contents instead of
-        ' being added to them. The message box below offers only OK, so the user cannot cancel the
-        ' switch. The box is modal, so the words are added only after it is closed.
         ListBox1.Items.Clear()
         MessageBox.Show("You have chosen to change to the short list." + ControlChars.NewLine + ControlChars.NewLine + "Potentially offensive words may be viewed with this setting." + ControlChars.NewLine + ControlChars.NewLine + "Use this setting with caution!!!!", "SYF - Word List is Changing WARNING!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         'change the word list data source code here
         ListBox1.Items.Add("3rd eye")
-        ' Items.Add does not reject duplicates. Spaced, joined and hyphenated spellings of the
-        ' same phrase are separate entries, and each one counts toward badwordtotal.
         ListBox1.Items.Add("3rd leg")
         ListBox1.Items.Add("3rdeye")
         ListBox1.Items.Add("3rdleg")
@@ -599,8 +589,6 @@ Partial Public Class Form1
         ListBox1.Items.Add("willie wanker")
         ListBox1.Items.Add("williewanker")
         ListBox1.Items.Add("wuutang")
-        ' This block is added after the "w" entries, so the list's insertion order is not fully
-        ' alphabetical. The total count does not depend on the order.
         ListBox1.Items.Add("ass bagger")
         ListBox1.Items.Add("ass blaster")
         ListBox1.Items.Add("ass clown")
@@ -654,16 +642,10 @@ Partial Public Class Form1
         ListBox1.Items.Add("asswhore")
         ListBox1.Items.Add("asswipe")
 
-        ' The count is taken after every Add and before the lowercasing pass. Lowercasing replaces
-        ' items in place and never adds or removes any, so the count stays valid for both loops
-        ' below.
         badwordtotal = ListBox1.Items.Count
 
         'lists all items to lower case!
         For z = 0 To badwordtotal - 1
-            ' Each item is replaced by its lowercase form, so every stored entry is lowercase even
-            ' if an entry above is later typed with capitals. ToLower uses the current culture's
-            ' casing rules.
             ListBox1.Items(z) = ListBox1.Items(z).ToString.ToLower
             ' The badword array, which the save loop below writes out, holds the same list from
             ' index 1.
@@ -672,33 +654,15 @@ Partial Public Class Form1
 
 
 
-        ' badwordtotal is an integer here, and the & operator turns it into text. With the
-        ' built-in list this shows 636.
         MessageBox.Show(badwordtotal & ControlChars.NewLine & "Words Placed in list")
 
-        ' The label shows the same count that is written as the first line of the file.
         Label2.Text = "Word Filters - Blocking " & badwordtotal & " Words From View"
 
-        ' The file name is relative, so it resolves against the process's current directory and
-        ' not necessarily the program's folder. DeletePermanently skips the Recycle Bin.
-        ' OnlyErrorDialogs means a failure is shown to the user in a dialog.
         My.Computer.FileSystem.DeleteFile("loader.wlf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
 
-        ' The old file was deleted just above, so AppendText starts a new file here, and the
-        ' append mode adds nothing to old content. If the delete step is removed, new lines would
-        ' be added after the previous file's contents and the count on the first line would no
-        ' longer start the file.
         Dim usFile2 As StreamWriter = File.AppendText("loader.wlf")
-        ' The first line holds the word count as text. The word lines and padding follow it, in
-        ' that order.
         usFile2.WriteLine(CStr(badwordtotal))
-        ' The words written here come from the badword array, read from index 1 up to
-        ' badwordtotal. This loop is 1-based while the lowercasing loop above is 0-based, and
-        ' that loop filled badword(1) from ListBox1.Items(0).
         For z = 1 To badwordtotal
-            ' An empty entry is skipped without writing a line. In that case fewer word lines
-            ' follow than the count on the first line, and any reader of the file must cope with
-            ' that.
             If badword(z) = "" Then
                 'don't print the string with no data in it
             Else
@@ -707,14 +671,9 @@ Partial Public Class Form1
         Next
         'this will clear the wlf if other data exists if modifications have been made  end value just over the max size which is 1000 or so
         For z = badwordtotal + 1 To 1200
-            ' WriteLine with no argument writes only the line terminator, so each padding line is
-            ' empty.
             usFile2.WriteLine()
         Next
-        ' Close flushes buffered lines to disk. Until this runs, the file may hold only part of
-        ' what was written.
         usFile2.Close()
-        ' This confirmation appears only after the writer has been closed.
         MessageBox.Show("The Filter List has been saved", "Filter List Saved", MessageBoxButtons.OK, MessageBoxIcon.Question)
 
 

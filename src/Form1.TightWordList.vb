@@ -3,18 +3,8 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 #Region "Words Board"
-    ''' <summary>
-    ''' Rebuilds the filter list from scratch on every click, in a fixed order: fill the list box,
-    ''' lowercase every entry, report the count, then overwrite the filter file. The file is written
-    ''' from the list box contents, so each step depends on the one before it.
-    ''' </summary>
     Private Sub Button46_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button46.Click
-        ' Clearing first keeps repeated clicks from stacking copies. Without it, a second click
-        ' would double both the count shown and the lines saved.
         ListBox1.Items.Clear()
-        ' Entries are typed in uppercase and lowercased in place further down. Each spelling is
-        ' its own entry, so spaced, joined, hyphenated and dotted forms sit side by side; nothing
-        ' here derives one form from another. Adding a new variant means adding its own line.
         ListBox1.Items.Add("420")
         ListBox1.Items.Add("666")
         ListBox1.Items.Add("2 ON 1")
@@ -124,8 +114,6 @@ Partial Public Class Form1
         ListBox1.Items.Add("BI SEXUAL")
         ListBox1.Items.Add("BIATCH")
         ListBox1.Items.Add("BIG ASS")
-        ' ListBox.Items.Add keeps duplicates. Repeated entries each add one to the total and each
-        ' get their own line in the saved file.
         ListBox1.Items.Add("BIG BITCH")
         ListBox1.Items.Add("BIG BITCH")
         ListBox1.Items.Add("BIG BUTT")
@@ -1148,60 +1136,27 @@ Partial Public Class Form1
         ListBox1.Items.Add("WUUTANG")
         ListBox1.Items.Add("XXX")
         ListBox1.Items.Add("YELLOW MAN")
-        ' Entries are stored exactly as typed and are never trimmed. Spaces inside or at the end
-        ' of an entry stay in the list and in the file.
         ListBox1.Items.Add("YELLOWMAN ")
 
-        ' Taken after the last Add and before any filtering, so this counts every entry,
-        ' duplicates included. With the 1132 Add calls above, this is 1132.
         badwordtotal = ListBox1.Items.Count
-        ' Index-based rewrite of each item. The collection keeps the same number of items while it
-        ' is being replaced, so indices stay valid. An empty list would make the upper bound -1
-        ' and the loop would not run.
         For z = 0 To badwordtotal - 1 Step 1
-            ' ToLower follows the current thread culture, so the lowercase form of a letter can
-            ' differ between machines with different regional settings. The string item is
-            ' replaced, not changed in place, because strings cannot be modified.
             ListBox1.Items(z) = ListBox1.Items(z).ToString.ToLower
             ' The badword array, which the Word Filters tab adds to, removes from and saves,
             ' holds the same list from index 1.
             badword(z + 1) = ListBox1.Items(z)
         Next
-        ' Shows the raw item count, duplicates included, with the label text on a second line.
         MessageBox.Show(CStr(badwordtotal) & vbCrLf & "Words Placed in list")
-        ' Uses the same total as the message box. The count on screen therefore matches the number
-        ' of entries in the list box, not the number of distinct words.
         Me.Label2.Text = "Word Filters - Blocking " & badwordtotal & " Words From View"
-        ' The relative path resolves against the process working directory, not the program
-        ' folder, so the file read or replaced depends on how the program was started. The file
-        ' must already exist here, because DeleteFile raises FileNotFoundException for a missing
-        ' path and this handler catches nothing. DeletePermanently skips the Recycle Bin, so the
-        ' old list cannot be recovered once this runs.
         My.Computer.FileSystem.DeleteFile("loader.wlf", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
-        ' AppendText creates the file if it is missing and otherwise adds to the end of it.
-        ' Deleting first is what makes the file hold only this run's list instead of the old list
-        ' followed by the new one. The writer uses UTF-8 encoding.
         Dim wnl As StreamWriter = File.AppendText("loader.wlf")
-        ' The header line is the entry count: 1132 entries give a header of 1132. The start-up
-        ' load reads that many word lines, so this value must stay in step with the number of
-        ' lines the loop below writes.
         wnl.WriteLine(CStr(badwordtotal))
-        ' Walks the list again after lowercasing, so only lowercase text reaches the file.
         For z = 0 To badwordtotal - 1 Step 1
-            ' Empty entries are skipped. Because the header is computed before this check,
-            ' skipping even one entry would leave the header out of step with the lines written.
-            ' None of the built-in entries is empty, so every item is written.
             If ListBox1.Items(z) <> "" Then
-                ' Each entry goes on its own line in list order, directly after the header.
                 wnl.WriteLine(ListBox1.Items(z))
 
             End If
         Next
-        ' Close flushes the buffered lines to disk and releases the file. Lines written before
-        ' this point may not be on disk yet, and the file stays locked until the writer is closed.
         wnl.Close()
-        ' Shown only after Close returns, so the message appears once the file has been written
-        ' and released.
         MessageBox.Show("The Filter List has been saved", "Filter List Saved", MessageBoxButtons.OK, MessageBoxIcon.Question)
     End Sub
 #End Region

@@ -17,7 +17,6 @@ Public Class deleteurlfiles
                 End If
             Next
         Catch ex As Exception
-            ' A failure ends the loop, so the files after it remain.
             Console.WriteLine("The process failed: {0}", ex.ToString())
         End Try
         MessageBox.Show("done")
