@@ -16,44 +16,44 @@ Partial Public Class Form1
         My.Computer.FileSystem.DeleteFile("msp404mm.dll", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
         Dim mysettings As System.IO.StreamWriter
         mysettings = File.AppendText("msp404mm.dll")
-        If CheckBox1.Checked = True = True Then
+        If CheckBox1.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
         ' No preset sets CheckBox3, so this line keeps whatever the user last chose.
-        If CheckBox3.Checked = True = True Then
+        If CheckBox3.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox4.Checked = True = True Then
+        If CheckBox4.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox5.Checked = True = True Then
+        If CheckBox5.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox6.Checked = True = True Then
+        If CheckBox6.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox7.Checked = True = True Then
+        If CheckBox7.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox8.Checked = True = True Then
+        If CheckBox8.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
         ' CheckBox9 is also left alone by every preset and is written as it stands.
-        If CheckBox9.Checked = True = True Then
+        If CheckBox9.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
@@ -75,42 +75,42 @@ Partial Public Class Form1
         My.Computer.FileSystem.DeleteFile("msp404mm.dll", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
         Dim mysettings As System.IO.StreamWriter
         mysettings = File.AppendText("msp404mm.dll")
-        If CheckBox1.Checked = True = True Then
+        If CheckBox1.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox3.Checked = True = True Then
+        If CheckBox3.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox4.Checked = True = True Then
+        If CheckBox4.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox5.Checked = True = True Then
+        If CheckBox5.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox6.Checked = True = True Then
+        If CheckBox6.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox7.Checked = True = True Then
+        If CheckBox7.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox8.Checked = True = True Then
+        If CheckBox8.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox9.Checked = True = True Then
+        If CheckBox9.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
@@ -132,42 +132,42 @@ Partial Public Class Form1
         My.Computer.FileSystem.DeleteFile("msp404mm.dll", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
         Dim mysettings As System.IO.StreamWriter
         mysettings = File.AppendText("msp404mm.dll")
-        If CheckBox1.Checked = True = True Then
+        If CheckBox1.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox3.Checked = True = True Then
+        If CheckBox3.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox4.Checked = True = True Then
+        If CheckBox4.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox5.Checked = True = True Then
+        If CheckBox5.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox6.Checked = True = True Then
+        If CheckBox6.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox7.Checked = True = True Then
+        If CheckBox7.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox8.Checked = True = True Then
+        If CheckBox8.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox9.Checked = True = True Then
+        If CheckBox9.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
@@ -189,42 +189,42 @@ Partial Public Class Form1
         My.Computer.FileSystem.DeleteFile("msp404mm.dll", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
         Dim mysettings As System.IO.StreamWriter
         mysettings = File.AppendText("msp404mm.dll")
-        If CheckBox1.Checked = True = True Then
+        If CheckBox1.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox3.Checked = True = True Then
+        If CheckBox3.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox4.Checked = True = True Then
+        If CheckBox4.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox5.Checked = True = True Then
+        If CheckBox5.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox6.Checked = True = True Then
+        If CheckBox6.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox7.Checked = True = True Then
+        If CheckBox7.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox8.Checked = True = True Then
+        If CheckBox8.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
         End If
-        If CheckBox9.Checked = True = True Then
+        If CheckBox9.Checked Then
             mysettings.WriteLine("true")
         Else
             mysettings.WriteLine("false")
