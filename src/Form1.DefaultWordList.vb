@@ -769,7 +769,7 @@ Partial Public Class Form1
         End If
 
         Dim yx As StreamWriter = File.AppendText("loader.wlf")
-        yx.WriteLine(CStr(badwordtotal))
+        yx.WriteLine(badwordtotal)
 
         For z = 1 To badwordtotal
             If badword(z) <> "" Then

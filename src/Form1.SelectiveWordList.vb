@@ -1150,7 +1150,7 @@ Partial Public Class Form1
         Label2.Text = "Word Filters - Blocking " & badwordtotal & " Words From View"
         My.Computer.FileSystem.DeleteFile("loader.wlf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
         Dim myfile As StreamWriter = File.AppendText("loader.wlf")
-        myfile.WriteLine(CStr(badwordtotal))
+        myfile.WriteLine(badwordtotal)
         For z = 1 To badwordtotal
             If badword(z) <> "" Then
                 myfile.WriteLine(badword(z))

@@ -228,7 +228,7 @@ Partial Public Class Form1
         My.Computer.FileSystem.DeleteFile("loader.wlf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
         Dim bwc99 As IO.StreamWriter
         bwc99 = IO.File.AppendText("loader.wlf")
-        bwc99.WriteLine(CStr(badwordtotal))
+        bwc99.WriteLine(badwordtotal)
         For z = 1 To badwordtotal
             If badword(z) <> "" Then
                 bwc99.WriteLine(badword(z))
@@ -673,7 +673,7 @@ Partial Public Class Form1
         My.Computer.FileSystem.DeleteFile("loadurl.wlf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
         Dim bwc99 As IO.StreamWriter
         bwc99 = IO.File.AppendText("loadurl.wlf")
-        bwc99.WriteLine(CStr(numberblockedurl))
+        bwc99.WriteLine(numberblockedurl)
         For z = 1 To numberblockedurl
             If blockedurl(z) <> "" Then
                 bwc99.WriteLine(blockedurl(z))

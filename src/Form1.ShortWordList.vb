@@ -661,7 +661,7 @@ Partial Public Class Form1
         My.Computer.FileSystem.DeleteFile("loader.wlf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
 
         Dim usFile2 As StreamWriter = File.AppendText("loader.wlf")
-        usFile2.WriteLine(CStr(badwordtotal))
+        usFile2.WriteLine(badwordtotal)
         For z = 1 To badwordtotal
             If badword(z) = "" Then
                 'don't print the string with no data in it

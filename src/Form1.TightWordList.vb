@@ -1145,11 +1145,11 @@ Partial Public Class Form1
             ' holds the same list from index 1.
             badword(z + 1) = ListBox1.Items(z)
         Next
-        MessageBox.Show(CStr(badwordtotal) & vbCrLf & "Words Placed in list")
+        MessageBox.Show(badwordtotal & vbCrLf & "Words Placed in list")
         Me.Label2.Text = "Word Filters - Blocking " & badwordtotal & " Words From View"
         My.Computer.FileSystem.DeleteFile("loader.wlf", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
         Dim wnl As StreamWriter = File.AppendText("loader.wlf")
-        wnl.WriteLine(CStr(badwordtotal))
+        wnl.WriteLine(badwordtotal)
         For z = 0 To badwordtotal - 1 Step 1
             If ListBox1.Items(z) <> "" Then
                 wnl.WriteLine(ListBox1.Items(z))
