@@ -768,20 +768,20 @@ Partial Public Class Form1
             My.Computer.FileSystem.DeleteFile("loader.wlf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
         End If
 
-        Dim yx As StreamWriter = File.AppendText("loader.wlf")
-        yx.WriteLine(badwordtotal)
+        Dim twords As StreamWriter = File.AppendText("loader.wlf")
+        twords.WriteLine(badwordtotal)
 
         For z = 1 To badwordtotal
             If badword(z) <> "" Then
-                yx.WriteLine(badword(z))
+                twords.WriteLine(badword(z))
             End If
         Next
 
         For z = badwordtotal + 1 To 1200
-            yx.WriteLine()
+            twords.WriteLine()
         Next
 
-        yx.Close()
+        twords.Close()
 
 
         MessageBox.Show("The Filter List has been saved", "Filter List Saved", MessageBoxButtons.OK, MessageBoxIcon.Question)

@@ -64,19 +64,19 @@ Partial Public Class Form1
     Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
 
         My.Computer.FileSystem.DeleteFile("fext.wlf", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
-        Dim textWriter As System.IO.StreamWriter = System.IO.File.AppendText("fext.wlf")
+        Dim fext As System.IO.StreamWriter = System.IO.File.AppendText("fext.wlf")
         ' File layout: the count on the first line, then the non-empty entries, then blank padding
         ' lines.
-        textWriter.WriteLine(numberblockedurlext)
+        fext.WriteLine(numberblockedurlext)
         For z = 1 To numberblockedurlext
             If blockedurlext(z) <> "" Then
-                textWriter.WriteLine(blockedurlext(z))
+                fext.WriteLine(blockedurlext(z))
             End If
         Next
         For z = numberblockedurlext To 120
-            textWriter.WriteLine()
+            fext.WriteLine()
         Next
-        textWriter.Close()
+        fext.Close()
         MessageBox.Show("The URL Extension List has been saved", "URL Extension List Saved", MessageBoxButtons.OK, MessageBoxIcon.Question)
 
 
@@ -92,10 +92,10 @@ Partial Public Class Form1
                 p.Kill()
             Next
 
-            Dim Start2, Finish2 As Double
-            Start2 = Timer
-            Finish2 = Start2 + 0.2
-            Do While Timer < Finish2
+            Dim Start, Finish As Double
+            Start = Timer
+            Finish = Start + 0.2
+            Do While Timer < Finish
             Loop
         Next
         MessageBox.Show("BROWZoff Technology stopped." & vbNewLine & "Access to Internet Browsers allowed", "BROWZoff Technology", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

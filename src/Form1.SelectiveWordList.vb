@@ -1149,17 +1149,17 @@ Partial Public Class Form1
         MessageBox.Show(badwordtotal & vbNewLine & "Words Placed in list")
         Label2.Text = "Word Filters - Blocking " & badwordtotal & " Words From View"
         My.Computer.FileSystem.DeleteFile("loader.wlf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
-        Dim myfile As StreamWriter = File.AppendText("loader.wlf")
-        myfile.WriteLine(badwordtotal)
+        Dim twords As StreamWriter = File.AppendText("loader.wlf")
+        twords.WriteLine(badwordtotal)
         For z = 1 To badwordtotal
             If badword(z) <> "" Then
-                myfile.WriteLine(badword(z))
+                twords.WriteLine(badword(z))
             End If
         Next
         For z = badwordtotal + 1 To 1200
-            myfile.WriteLine()
+            twords.WriteLine()
         Next
-        myfile.Close()
+        twords.Close()
         MessageBox.Show("The Filter List has been saved", "Filter List Saved", MessageBoxButtons.OK, MessageBoxIcon.Question)
     End Sub
 End Class

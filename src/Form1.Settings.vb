@@ -47,23 +47,23 @@ Partial Public Class Form1
         printhead1 = "SYF Safer Internet Filter " & vbCr & vbCr & "URL List - "
 
         'Load Boot Timer Settings
-        Dim iznu As IO.StreamReader
-        iznu = New IO.StreamReader("setup.wlf")
-        TextBox10.Text = iznu.ReadLine
-        TextBox11.Text = iznu.ReadLine
-        errorpagestring = iznu.ReadLine
-        iznu.Close()
+        Dim tsetup As IO.StreamReader
+        tsetup = New IO.StreamReader("setup.wlf")
+        TextBox10.Text = tsetup.ReadLine
+        TextBox11.Text = tsetup.ReadLine
+        errorpagestring = tsetup.ReadLine
+        tsetup.Close()
 
 
         'Load Favz
-        Dim mas1 As IO.StreamReader
-        mas1 = New IO.StreamReader("favz.wlf")
-        nlines = mas1.ReadLine
+        Dim tfavz As IO.StreamReader
+        tfavz = New IO.StreamReader("favz.wlf")
+        nlines = tfavz.ReadLine
         For lnumber = 1 To nlines
-            furltext(lnumber) = mas1.ReadLine
-            favurl(lnumber) = mas1.ReadLine
+            furltext(lnumber) = tfavz.ReadLine
+            favurl(lnumber) = tfavz.ReadLine
         Next lnumber
-        mas1.Close()
+        tfavz.Close()
         favname1.Text = furltext(1)
         favname2.Text = furltext(2)
         favname3.Text = furltext(3)
@@ -226,19 +226,19 @@ Partial Public Class Form1
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         'Save WordList
         My.Computer.FileSystem.DeleteFile("loader.wlf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
-        Dim bwc99 As IO.StreamWriter
-        bwc99 = IO.File.AppendText("loader.wlf")
-        bwc99.WriteLine(badwordtotal)
+        Dim twords As IO.StreamWriter
+        twords = IO.File.AppendText("loader.wlf")
+        twords.WriteLine(badwordtotal)
         For z = 1 To badwordtotal
             If badword(z) <> "" Then
-                bwc99.WriteLine(badword(z))
+                twords.WriteLine(badword(z))
             End If
         Next
 
         For z = badwordtotal + 1 To 1200
-            bwc99.WriteLine()
+            twords.WriteLine()
         Next
-        bwc99.Close()
+        twords.Close()
 
         MessageBox.Show("The Filter List has been saved", "Filter List Saved", MessageBoxButtons.OK, MessageBoxIcon.Question)
     End Sub
@@ -247,39 +247,39 @@ Partial Public Class Form1
         'favorites save button
 
         My.Computer.FileSystem.DeleteFile("favz.wlf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
-        Dim bwc As IO.StreamWriter
-        bwc = IO.File.AppendText("favz.wlf")
-        bwc.WriteLine("10")
-        bwc.WriteLine(favname1.Text)
-        bwc.WriteLine(favurl1.Text)
-        bwc.WriteLine(favname2.Text)
-        bwc.WriteLine(TextBox1.Text)
-        bwc.WriteLine(favname3.Text)
-        bwc.WriteLine(TextBox2.Text)
-        bwc.WriteLine(favname4.Text)
-        bwc.WriteLine(TextBox3.Text)
-        bwc.WriteLine(favname5.Text)
-        bwc.WriteLine(TextBox4.Text)
-        bwc.WriteLine(favname6.Text)
-        bwc.WriteLine(TextBox5.Text)
-        bwc.WriteLine(favname7.Text)
-        bwc.WriteLine(TextBox6.Text)
-        bwc.WriteLine(favname8.Text)
-        bwc.WriteLine(TextBox7.Text)
-        bwc.WriteLine(favname9.Text)
-        bwc.WriteLine(TextBox8.Text)
-        bwc.WriteLine(favname10.Text)
-        bwc.WriteLine(TextBox9.Text)
-        bwc.Close()
+        Dim tfavz As IO.StreamWriter
+        tfavz = IO.File.AppendText("favz.wlf")
+        tfavz.WriteLine("10")
+        tfavz.WriteLine(favname1.Text)
+        tfavz.WriteLine(favurl1.Text)
+        tfavz.WriteLine(favname2.Text)
+        tfavz.WriteLine(TextBox1.Text)
+        tfavz.WriteLine(favname3.Text)
+        tfavz.WriteLine(TextBox2.Text)
+        tfavz.WriteLine(favname4.Text)
+        tfavz.WriteLine(TextBox3.Text)
+        tfavz.WriteLine(favname5.Text)
+        tfavz.WriteLine(TextBox4.Text)
+        tfavz.WriteLine(favname6.Text)
+        tfavz.WriteLine(TextBox5.Text)
+        tfavz.WriteLine(favname7.Text)
+        tfavz.WriteLine(TextBox6.Text)
+        tfavz.WriteLine(favname8.Text)
+        tfavz.WriteLine(TextBox7.Text)
+        tfavz.WriteLine(favname9.Text)
+        tfavz.WriteLine(TextBox8.Text)
+        tfavz.WriteLine(favname10.Text)
+        tfavz.WriteLine(TextBox9.Text)
+        tfavz.Close()
 
 
         My.Computer.FileSystem.DeleteFile("setup.wlf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
-        Dim bwc2 As IO.StreamWriter
-        bwc2 = IO.File.AppendText("setup.wlf")
-        bwc2.WriteLine(TextBox10.Text)
-        bwc2.WriteLine(TextBox11.Text)
-        bwc2.WriteLine(errorpagestring)
-        bwc2.Close()
+        Dim tsetup As IO.StreamWriter
+        tsetup = IO.File.AppendText("setup.wlf")
+        tsetup.WriteLine(TextBox10.Text)
+        tsetup.WriteLine(TextBox11.Text)
+        tsetup.WriteLine(errorpagestring)
+        tsetup.Close()
 
         MessageBox.Show("Your Favorites List Has Been Saved", "Favorites List Completed", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
@@ -430,17 +430,17 @@ Partial Public Class Form1
     Public Sub mainmenuload()
 
         'GET MainMenu Settings
-        Dim simport2 As IO.StreamReader
-        simport2 = New IO.StreamReader("msp404mm.dll")
-        mmck1 = simport2.ReadLine
-        mmck3 = simport2.ReadLine
-        mmck4 = simport2.ReadLine
-        mmck5 = simport2.ReadLine
-        mmck6 = simport2.ReadLine
-        mmck7 = simport2.ReadLine
-        mmck8 = simport2.ReadLine
-        mmck9 = simport2.ReadLine
-        simport2.Close()
+        Dim mysettings As IO.StreamReader
+        mysettings = New IO.StreamReader("msp404mm.dll")
+        mmck1 = mysettings.ReadLine
+        mmck3 = mysettings.ReadLine
+        mmck4 = mysettings.ReadLine
+        mmck5 = mysettings.ReadLine
+        mmck6 = mysettings.ReadLine
+        mmck7 = mysettings.ReadLine
+        mmck8 = mysettings.ReadLine
+        mmck9 = mysettings.ReadLine
+        mysettings.Close()
 
         If mmck1 = "true" Then : CheckBox1.Checked = True : Else : CheckBox1.Checked = False : End If
         If mmck3 = "true" Then : CheckBox3.Checked = True : Else : CheckBox3.Checked = False : End If
@@ -533,55 +533,55 @@ Partial Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         'save the main menu settings
         My.Computer.FileSystem.DeleteFile("msp404mm.dll", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
-        Dim vtc1 As IO.StreamWriter
-        vtc1 = IO.File.AppendText("msp404mm.dll")
+        Dim mysettings As IO.StreamWriter
+        mysettings = IO.File.AppendText("msp404mm.dll")
 
         If CheckBox1.Checked Then
-            vtc1.WriteLine("true")
+            mysettings.WriteLine("true")
         Else
-            vtc1.WriteLine("false")
+            mysettings.WriteLine("false")
         End If
 
         If CheckBox3.Checked Then
-            vtc1.WriteLine("true")
+            mysettings.WriteLine("true")
         Else
-            vtc1.WriteLine("false")
+            mysettings.WriteLine("false")
         End If
 
 
         If CheckBox4.Checked Then
-            vtc1.WriteLine("true")
+            mysettings.WriteLine("true")
         Else
-            vtc1.WriteLine("false")
+            mysettings.WriteLine("false")
         End If
         If CheckBox5.Checked Then
-            vtc1.WriteLine("true")
+            mysettings.WriteLine("true")
         Else
-            vtc1.WriteLine("false")
+            mysettings.WriteLine("false")
         End If
         If CheckBox6.Checked Then
-            vtc1.WriteLine("true")
+            mysettings.WriteLine("true")
         Else
-            vtc1.WriteLine("false")
+            mysettings.WriteLine("false")
         End If
         If CheckBox7.Checked Then
-            vtc1.WriteLine("true")
+            mysettings.WriteLine("true")
         Else
-            vtc1.WriteLine("false")
+            mysettings.WriteLine("false")
         End If
         If CheckBox8.Checked Then
-            vtc1.WriteLine("true")
+            mysettings.WriteLine("true")
         Else
-            vtc1.WriteLine("false")
+            mysettings.WriteLine("false")
         End If
         If CheckBox9.Checked Then
-            vtc1.WriteLine("true")
+            mysettings.WriteLine("true")
         Else
-            vtc1.WriteLine("false")
+            mysettings.WriteLine("false")
         End If
 
         MessageBox.Show("Main setting changes are now complete", "Main Setup Completed", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        vtc1.Close()
+        mysettings.Close()
     End Sub
 
     Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
@@ -671,19 +671,19 @@ Partial Public Class Form1
         'save URL list
 
         My.Computer.FileSystem.DeleteFile("loadurl.wlf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
-        Dim bwc99 As IO.StreamWriter
-        bwc99 = IO.File.AppendText("loadurl.wlf")
-        bwc99.WriteLine(numberblockedurl)
+        Dim turls As IO.StreamWriter
+        turls = IO.File.AppendText("loadurl.wlf")
+        turls.WriteLine(numberblockedurl)
         For z = 1 To numberblockedurl
             If blockedurl(z) <> "" Then
-                bwc99.WriteLine(blockedurl(z))
+                turls.WriteLine(blockedurl(z))
             End If
         Next
 
         For z = numberblockedurl To 120
-            bwc99.WriteLine()
+            turls.WriteLine()
         Next
-        bwc99.Close()
+        turls.Close()
 
         MessageBox.Show("The URL List has been saved", "URL List Saved", MessageBoxButtons.OK, MessageBoxIcon.Question)
     End Sub

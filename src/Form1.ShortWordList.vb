@@ -660,20 +660,20 @@ Partial Public Class Form1
 
         My.Computer.FileSystem.DeleteFile("loader.wlf", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
 
-        Dim usFile2 As StreamWriter = File.AppendText("loader.wlf")
-        usFile2.WriteLine(badwordtotal)
+        Dim twords As StreamWriter = File.AppendText("loader.wlf")
+        twords.WriteLine(badwordtotal)
         For z = 1 To badwordtotal
             If badword(z) = "" Then
                 'don't print the string with no data in it
             Else
-                usFile2.WriteLine(badword(z))
+                twords.WriteLine(badword(z))
             End If
         Next
         'this will clear the wlf if other data exists if modifications have been made  end value just over the max size which is 1000 or so
         For z = badwordtotal + 1 To 1200
-            usFile2.WriteLine()
+            twords.WriteLine()
         Next
-        usFile2.Close()
+        twords.Close()
         MessageBox.Show("The Filter List has been saved", "Filter List Saved", MessageBoxButtons.OK, MessageBoxIcon.Question)
 
 

@@ -1148,15 +1148,15 @@ Partial Public Class Form1
         MessageBox.Show(badwordtotal & vbCrLf & "Words Placed in list")
         Me.Label2.Text = "Word Filters - Blocking " & badwordtotal & " Words From View"
         My.Computer.FileSystem.DeleteFile("loader.wlf", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
-        Dim wnl As StreamWriter = File.AppendText("loader.wlf")
-        wnl.WriteLine(badwordtotal)
+        Dim twords As StreamWriter = File.AppendText("loader.wlf")
+        twords.WriteLine(badwordtotal)
         For z = 0 To badwordtotal - 1 Step 1
             If ListBox1.Items(z) <> "" Then
-                wnl.WriteLine(ListBox1.Items(z))
+                twords.WriteLine(ListBox1.Items(z))
 
             End If
         Next
-        wnl.Close()
+        twords.Close()
         MessageBox.Show("The Filter List has been saved", "Filter List Saved", MessageBoxButtons.OK, MessageBoxIcon.Question)
     End Sub
 #End Region
