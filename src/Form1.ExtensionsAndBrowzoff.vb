@@ -28,7 +28,7 @@ Partial Public Class Form1
             blockedurlext(numberblockedurlext) = TextBox20.Text
             ListBox3.Items.Add(blockedurlext(numberblockedurlext))
             TextBox20.Text = ""
-            Label4.Text = "Extension Filters" & " - Blocking " & "" & numberblockedurlext & " " & "URLs extensions"
+            Label4.Text = "Extension Filters - Blocking " & numberblockedurlext & " URLs extensions"
         End If
 
     End Sub
@@ -50,7 +50,7 @@ Partial Public Class Form1
         Else
             ListBox3.Show()
             numberblockedurlext = numberblockedurlext - y
-            Label4.Text = "Extension Filters" & " - Blocking " & "" & numberblockedurlext & " " & "URLs extensions"
+            Label4.Text = "Extension Filters - Blocking " & numberblockedurlext & " URLs extensions"
         End If
 
 
