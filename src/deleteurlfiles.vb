@@ -5,9 +5,7 @@ Public Class deleteurlfiles
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
-            ' Only the top level of the current working directory is searched. A three-letter
-            ' pattern like this also matches extensions that merely start with ulf, so only
-            ' files whose extension is exactly ulf are deleted.
+            ' The pattern also matches extensions that only start with ulf, such as .ulfx
             For Each foundFile As String In _
            System.IO.Directory.GetFiles( _
             System.IO.Directory.GetCurrentDirectory(), "*.ulf")
